@@ -26,6 +26,14 @@ Public Class Settings
     '-----------------------------------------------------------------------------------------------------
     Public Shared Function load(ByVal filename As String) As Settings
         Dim setting As Settings = New Settings()
+        ' A missing file gives the defaults; Save writes what this reads back.
+        If IO.File.Exists(filename) Then
+            Dim fs As IO.FileStream = New IO.FileStream(filename, IO.FileMode.Open, IO.FileAccess.Read)
+            Dim ser As Xml.Serialization.XmlSerializer
+            ser = New Xml.Serialization.XmlSerializer(GetType(Settings))
+            setting = CType(ser.Deserialize(fs), Settings)
+            fs.Close()
+        End If
         Return setting
     End Function
 
@@ -53,7 +61,7 @@ Public Class Settings
     '-----------------------------------------------------------------------------------------------------
     Public Property DescLineMax() As Integer
         Get
-            Return DESC_LINE_MAX
+            Return _descLineMax
         End Get
         Set(ByVal Value As Integer)
             _descLineMax = Value
