@@ -436,8 +436,9 @@ Public Class TrapdConfFile
         For i = 0 To view.Count - 1
             rowv = view.Item(i)
             r = rowv.Row
-            writer.WriteLine("OID_ALIAS " & CStr(r("ENTERPRISE_ID")) & " " & _
-                                                    CStr(r("ENTERPRISE_NAME")))
+            ' Name first, then id, in the order Load reads them.
+            writer.WriteLine("OID_ALIAS " & CStr(r("ENTERPRISE_NAME")) & " " & _
+                                                    CStr(r("ENTERPRISE_ID")))
         Next
         view.Dispose()
 
