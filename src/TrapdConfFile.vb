@@ -326,6 +326,10 @@ Public Class TrapdConfFile
                 End Select
 
             End While
+            ' A file that ends inside an ACTION or EVENT block is refused; a cancelled read is not.
+            If mode <> LineMode.None AndAlso Not bAborted Then
+                Throw New TrapdConfFormatException(lineCount, "EDESC line is expected.", line)
+            End If
 
         Catch ex As TrapdConfFormatException
             ' Set before rethrowing, so the caller's flag also reflects the failure.

@@ -9,6 +9,7 @@ Public Class LoadErrorTests
     <InlineData("ACTION 0 ""t"" cmd|# comment", "Line(2) In ACTION Definition SDESC line is expected.")>
     <InlineData("EVENT e .1 ""c"" s|FORMAT x|BOGUS", "Line(3) In EVENT Definition SDESC line is expected.")>
     <InlineData("ACTION 0 ""t"" cmd|SDESC|a|b|c|EDESC", "Line(5) In ACTION Definition/DESC Field  lines too much.")>
+    <InlineData("EVENT e .1 ""c"" s|SDESC|a", "Line(3) EDESC line is expected.")>
     <InlineData(Nothing, "Line(0) Format invalid")>
     Public Sub LoadRefusesAMalformedFile(ByVal lines As String, ByVal message As String)
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "no-such-trapd.conf")
