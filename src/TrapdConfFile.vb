@@ -364,137 +364,140 @@ Public Class TrapdConfFile
     Public Shared Sub Save(ByVal filename As String, ByVal confData As TrapdConfData)
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding(932)
         Dim writer As System.IO.StreamWriter = New System.IO.StreamWriter(filename, False, enc)
-        ' Requires at least one VERSION row; only the first is written.
-        writer.WriteLine("VERSION " & CStr(confData.VERSION.Rows(0)("VERSION_STR")))
-        writer.WriteLine("############################################################################" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "# Display Categories:" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "# Categories 0 and 1 are required, and cannot be modified by the user," & vbCrLf & _
-                         "# however, their category names never show up.  These can be used" & vbCrLf & _
-                         "# as categories in the trap formats below to ""IGNORE"" (don't log or" & vbCrLf & _
-                         "# display) or to ""LOGONLY"" (don't display) events." & vbCrLf & _
-                         "# Category 2 is required but it's title may be changed via this file." & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "#")
+        Try
+            ' Requires at least one VERSION row; only the first is written.
+            writer.WriteLine("VERSION " & CStr(confData.VERSION.Rows(0)("VERSION_STR")))
+            writer.WriteLine("############################################################################" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "# Display Categories:" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "# Categories 0 and 1 are required, and cannot be modified by the user," & vbCrLf & _
+                             "# however, their category names never show up.  These can be used" & vbCrLf & _
+                             "# as categories in the trap formats below to ""IGNORE"" (don't log or" & vbCrLf & _
+                             "# display) or to ""LOGONLY"" (don't display) events." & vbCrLf & _
+                             "# Category 2 is required but it's title may be changed via this file." & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "#")
 
-        Dim view As System.Data.DataView
-        Dim r As System.Data.DataRow
-        Dim rowv As System.Data.DataRowView
-        Dim i As Integer
+            Dim view As System.Data.DataView
+            Dim r As System.Data.DataRow
+            Dim rowv As System.Data.DataRowView
+            Dim i As Integer
 
-        view = New System.Data.DataView(CType(confData.CATEGORY, System.Data.DataTable))
-        view.Sort = "CATEGORY_ID"
-
-
-        For i = 0 To view.Count - 1
-            rowv = view.Item(i)
-            r = rowv.Row
-
-            ' Titles are quoted so that spaces survive GetToken on reload. For the same reason a
-            ' title must not contain a double quote.
-            writer.Write("CATEGORY " & CStr(r("CATEGORY_ID")) & " """ & CStr(r("CATEGORY_TITLE1")) & """")
-            ' A missing TITLE2 is left out here; Load then copies TITLE1 into it.
-            If r.IsNull("CATEGORY_TITLE2") OrElse CStr(r("CATEGORY_TITLE2")) = "" Then
-                writer.WriteLine()
-            Else
-                writer.WriteLine(" """ & CStr(r("CATEGORY_TITLE2")) & """")
-            End If
-
-        Next
-        view.Dispose()
+            view = New System.Data.DataView(CType(confData.CATEGORY, System.Data.DataTable))
+            view.Sort = "CATEGORY_ID"
 
 
-        writer.WriteLine("############################################################################" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "# Operator-initiated (manual) Actions:" & vbCrLf & _
-                         "#")
+            For i = 0 To view.Count - 1
+                rowv = view.Item(i)
+                r = rowv.Row
 
-        view = New System.Data.DataView(CType(confData.ACTION, System.Data.DataTable))
-        view.Sort = "ACTION_TITLE"
+                ' Titles are quoted so that spaces survive GetToken on reload. For the same reason a
+                ' title must not contain a double quote.
+                writer.Write("CATEGORY " & CStr(r("CATEGORY_ID")) & " """ & CStr(r("CATEGORY_TITLE1")) & """")
+                ' A missing TITLE2 is left out here; Load then copies TITLE1 into it.
+                If r.IsNull("CATEGORY_TITLE2") OrElse CStr(r("CATEGORY_TITLE2")) = "" Then
+                    writer.WriteLine()
+                Else
+                    writer.WriteLine(" """ & CStr(r("CATEGORY_TITLE2")) & """")
+                End If
 
-        For i = 0 To view.Count - 1
-            rowv = view.Item(i)
-            r = rowv.Row
-            ' Timeout and title are written first as tokens. The command goes last because Load
-            ' takes it as the rest of the line.
-            writer.WriteLine("ACTION " & CStr(r("ACTION_TIMEOUT")) & " """ & _
-                                CStr(r("ACTION_TITLE")) & """ " & CStr(r("ACTION_COMMAND")))
-            writer.WriteLine("SDESC")
-            ' ACTION_COMMENT already ends each line with CRLF, so Write keeps EDESC on its own
-            ' line.
-            writer.Write(r("ACTION_COMMENT"))
-            writer.WriteLine("EDESC")
-        Next
-        view.Dispose()
+            Next
+            view.Dispose()
 
-        writer.WriteLine("############################################################################" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "# Enterprise:" & vbCrLf & _
-                         "#")
 
-        view = New System.Data.DataView(CType(confData.ENTERPRISE, System.Data.DataTable))
-        view.Sort = "ENTERPRISE_NAME"
-        ' Aliases with an empty ENTERPRISE_ID are left out of the file.
-        view.RowFilter = "ENTERPRISE_ID <> ''"
-        For i = 0 To view.Count - 1
-            rowv = view.Item(i)
-            r = rowv.Row
-            ' Name first, then id, in the order Load reads them.
-            writer.WriteLine("OID_ALIAS " & CStr(r("ENTERPRISE_NAME")) & " " & _
-                                                    CStr(r("ENTERPRISE_ID")))
-        Next
-        view.Dispose()
+            writer.WriteLine("############################################################################" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "# Operator-initiated (manual) Actions:" & vbCrLf & _
+                             "#")
 
-        writer.WriteLine("############################################################################" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "# Event formats and actions:")
+            view = New System.Data.DataView(CType(confData.ACTION, System.Data.DataTable))
+            view.Sort = "ACTION_TITLE"
 
-        view = New System.Data.DataView(CType(confData._EVENT, System.Data.DataTable))
-        view.Sort = "EVENT_NAME"
-        For i = 0 To view.Count - 1
-            rowv = view.Item(i)
-            r = rowv.Row
+            For i = 0 To view.Count - 1
+                rowv = view.Item(i)
+                r = rowv.Row
+                ' Timeout and title are written first as tokens. The command goes last because Load
+                ' takes it as the rest of the line.
+                writer.WriteLine("ACTION " & CStr(r("ACTION_TIMEOUT")) & " """ & _
+                                    CStr(r("ACTION_TITLE")) & """ " & CStr(r("ACTION_COMMAND")))
+                writer.WriteLine("SDESC")
+                ' ACTION_COMMENT already ends each line with CRLF, so Write keeps EDESC on its own
+                ' line.
+                writer.Write(r("ACTION_COMMENT"))
+                writer.WriteLine("EDESC")
+            Next
+            view.Dispose()
 
-            ' Three bare # lines separate events; Load skips them between blocks.
-            writer.Write("#" & vbCrLf & _
-                         "#" & vbCrLf & _
-                         "#" & vbCrLf)
-            ' Only the category is quoted. Name, OID and severity must not contain spaces, because
-            ' Load splits them at spaces.
-            writer.WriteLine("EVENT " & CStr(r("EVENT_NAME")) & " " & CStr(r("EVENT_OID")) & _
-                               " """ & CStr(r("EVENT_CATEGORY")) & """ " & CStr(r("EVENT_SEVERITY")))
-            ' Options are written only when set, in the order FORMAT, EXEC, DISPLAY, NODES,
-            ' FORWARD; Load accepts any order.
-            If Not r.IsNull("EVENT_FORMAT") Then
-                writer.WriteLine("FORMAT " & CStr(r("EVENT_FORMAT")))
-            End If
-            If Not r.IsNull("EVENT_EXEC") Then
-                writer.WriteLine("EXEC " & CStr(r("EVENT_EXEC")))
-            End If
-            If Not r.IsNull("EVENT_DISPLAY") Then
-                writer.WriteLine("DISPLAY " & CStr(r("EVENT_DISPLAY")))
-            End If
-            If Not r.IsNull("EVENT_NODES") Then
-                writer.WriteLine("NODES " & CStr(r("EVENT_NODES")))
-            End If
-            If Not r.IsNull("EVENT_FORWARD") Then
-                writer.WriteLine("FORWARD " & CStr(r("EVENT_FORWARD")))
-            End If
-            writer.WriteLine("SDESC")
-            ' As with actions, the stored description carries its own line ends.
-            If Not r.IsNull("EVENT_DESCRIPTION") Then
-                writer.Write(r("EVENT_DESCRIPTION"))
-            End If
-            writer.WriteLine("EDESC")
-        Next
+            writer.WriteLine("############################################################################" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "# Enterprise:" & vbCrLf & _
+                             "#")
 
-        writer.WriteLine("#")
-        writer.WriteLine("# End of configuration for event formats and actions")
-        writer.WriteLine("#")
+            view = New System.Data.DataView(CType(confData.ENTERPRISE, System.Data.DataTable))
+            view.Sort = "ENTERPRISE_NAME"
+            ' Aliases with an empty ENTERPRISE_ID are left out of the file.
+            view.RowFilter = "ENTERPRISE_ID <> ''"
+            For i = 0 To view.Count - 1
+                rowv = view.Item(i)
+                r = rowv.Row
+                ' Name first, then id, in the order Load reads them.
+                writer.WriteLine("OID_ALIAS " & CStr(r("ENTERPRISE_NAME")) & " " & _
+                                                        CStr(r("ENTERPRISE_ID")))
+            Next
+            view.Dispose()
 
-        ' Close flushes the buffered output; the file is incomplete until then.
-        writer.Close()
+            writer.WriteLine("############################################################################" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "# Event formats and actions:")
+
+            view = New System.Data.DataView(CType(confData._EVENT, System.Data.DataTable))
+            view.Sort = "EVENT_NAME"
+            For i = 0 To view.Count - 1
+                rowv = view.Item(i)
+                r = rowv.Row
+
+                ' Three bare # lines separate events; Load skips them between blocks.
+                writer.Write("#" & vbCrLf & _
+                             "#" & vbCrLf & _
+                             "#" & vbCrLf)
+                ' Only the category is quoted. Name, OID and severity must not contain spaces, because
+                ' Load splits them at spaces.
+                writer.WriteLine("EVENT " & CStr(r("EVENT_NAME")) & " " & CStr(r("EVENT_OID")) & _
+                                   " """ & CStr(r("EVENT_CATEGORY")) & """ " & CStr(r("EVENT_SEVERITY")))
+                ' Options are written only when set, in the order FORMAT, EXEC, DISPLAY, NODES,
+                ' FORWARD; Load accepts any order.
+                If Not r.IsNull("EVENT_FORMAT") Then
+                    writer.WriteLine("FORMAT " & CStr(r("EVENT_FORMAT")))
+                End If
+                If Not r.IsNull("EVENT_EXEC") Then
+                    writer.WriteLine("EXEC " & CStr(r("EVENT_EXEC")))
+                End If
+                If Not r.IsNull("EVENT_DISPLAY") Then
+                    writer.WriteLine("DISPLAY " & CStr(r("EVENT_DISPLAY")))
+                End If
+                If Not r.IsNull("EVENT_NODES") Then
+                    writer.WriteLine("NODES " & CStr(r("EVENT_NODES")))
+                End If
+                If Not r.IsNull("EVENT_FORWARD") Then
+                    writer.WriteLine("FORWARD " & CStr(r("EVENT_FORWARD")))
+                End If
+                writer.WriteLine("SDESC")
+                ' As with actions, the stored description carries its own line ends.
+                If Not r.IsNull("EVENT_DESCRIPTION") Then
+                    writer.Write(r("EVENT_DESCRIPTION"))
+                End If
+                writer.WriteLine("EDESC")
+            Next
+
+            writer.WriteLine("#")
+            writer.WriteLine("# End of configuration for event formats and actions")
+            writer.WriteLine("#")
+        Finally
+            ' Close flushes the buffered output; the file is incomplete until then. It runs after a
+            ' failed write too, so the file is not left open.
+            writer.Close()
+        End Try
 
     End Sub
 
