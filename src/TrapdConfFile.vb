@@ -381,16 +381,14 @@ Public Class TrapdConfFile
 
             Dim view As System.Data.DataView
             Dim r As System.Data.DataRow
-            Dim rowv As System.Data.DataRowView
             Dim i As Integer
 
-            view = New System.Data.DataView(CType(confData.CATEGORY, System.Data.DataTable))
+            view = New System.Data.DataView(confData.CATEGORY)
             view.Sort = "CATEGORY_ID"
 
 
             For i = 0 To view.Count - 1
-                rowv = view.Item(i)
-                r = rowv.Row
+                r = view.Item(i).Row
 
                 ' Titles are quoted so that spaces survive GetToken on reload. For the same reason a
                 ' title must not contain a double quote.
@@ -411,12 +409,11 @@ Public Class TrapdConfFile
                              "# Operator-initiated (manual) Actions:" & vbCrLf & _
                              "#")
 
-            view = New System.Data.DataView(CType(confData.ACTION, System.Data.DataTable))
+            view = New System.Data.DataView(confData.ACTION)
             view.Sort = "ACTION_TITLE"
 
             For i = 0 To view.Count - 1
-                rowv = view.Item(i)
-                r = rowv.Row
+                r = view.Item(i).Row
                 ' Timeout and title are written first as tokens. The command goes last because Load
                 ' takes it as the rest of the line.
                 writer.WriteLine("ACTION " & CStr(r("ACTION_TIMEOUT")) & " """ & _
@@ -434,13 +431,12 @@ Public Class TrapdConfFile
                              "# Enterprise:" & vbCrLf & _
                              "#")
 
-            view = New System.Data.DataView(CType(confData.ENTERPRISE, System.Data.DataTable))
+            view = New System.Data.DataView(confData.ENTERPRISE)
             view.Sort = "ENTERPRISE_NAME"
             ' Aliases with an empty ENTERPRISE_ID are left out of the file.
             view.RowFilter = "ENTERPRISE_ID <> ''"
             For i = 0 To view.Count - 1
-                rowv = view.Item(i)
-                r = rowv.Row
+                r = view.Item(i).Row
                 ' Name first, then id, in the order Load reads them.
                 writer.WriteLine("OID_ALIAS " & CStr(r("ENTERPRISE_NAME")) & " " & _
                                                         CStr(r("ENTERPRISE_ID")))
@@ -451,11 +447,10 @@ Public Class TrapdConfFile
                              "#" & vbCrLf & _
                              "# Event formats and actions:")
 
-            view = New System.Data.DataView(CType(confData._EVENT, System.Data.DataTable))
+            view = New System.Data.DataView(confData._EVENT)
             view.Sort = "EVENT_NAME"
             For i = 0 To view.Count - 1
-                rowv = view.Item(i)
-                r = rowv.Row
+                r = view.Item(i).Row
 
                 ' Three bare # lines separate events; Load skips them between blocks.
                 writer.Write("#" & vbCrLf & _
